@@ -48,7 +48,11 @@ Public Class Form1
         MsgBox("Done.", MsgBoxStyle.Information, "Delete Page")
         Dim folder As String = Set_SaveFolder
         If folder = "" AndAlso dgPDF.RowCount > 0 Then folder = Mid(dgPDF("dgSaveas", 0).Value, 1, InStrRev(dgPDF("dgSaveas", 0).Value, "\"))
-        If Setting.chkOpen.Checked AndAlso folder <> "" Then Process.Start(folder.Replace("\"c, IO.Path.DirectorySeparatorChar))
+        ' The folder goes to the desktop's file manager by name: Mono's shell execute of a folder
+        ' does not reach xdg-open.
+        If Setting.chkOpen.Checked AndAlso folder <> "" Then
+            Process.Start(If(IO.Path.DirectorySeparatorChar = "/"c, "xdg-open", "explorer.exe"), """" & folder.Replace("\"c, IO.Path.DirectorySeparatorChar) & """")
+        End If
     End Sub
 
 End Class

@@ -59,14 +59,13 @@ Public Class Form1Tests
     End Sub
 
     <Test>
-    Public Sub StartDeletesThePages()
+    Public Sub StartDeletesThePagesInPlace()
         MakePdf("in.pdf")
         main.dgPDF.Rows.Add(Grid("in.pdf"))
-        SetPages(Sub(d)
-                 End Sub)
+        SetPages(Sub(d) d.rdoSaveOld.Checked = True)
         Dim seen = Answered(Sub() main.btnStart.PerformClick())
-        Assert.That(seen, Has.Count.EqualTo(1))
-        Dim reader As New PdfReader(Path.Combine(dir, "out", "in.pdf"))
+        Assert.That(seen, [Is].EqualTo({"Delete Page: Done."}))
+        Dim reader As New PdfReader(Path.Combine(dir, "in.pdf"))
         Assert.That(Widths(reader), [Is].EqualTo({100.0F, 400.0F, 500.0F}))
         Assert.That(reader.IsEncrypted(), [Is].False)
     End Sub
