@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Runs an action that may show message boxes, closes each one as it appears and hands back
 ''' what they said, as "caption: text" (Mono keeps the text in the box's msgbox_text field).

@@ -1,8 +1,3 @@
-Imports System.IO
-Imports iTextSharp.text
-Imports iTextSharp.text.pdf
-Imports DoDeletePage
-
 Public Class Form1Tests
     Private main As Form1
     Private dir As String

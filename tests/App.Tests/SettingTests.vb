@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports DoDeletePage
-
 Public Class SettingTests
     Private main As Form1
 
