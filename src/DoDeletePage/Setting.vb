@@ -19,6 +19,45 @@ Public Class Setting
             Exit Sub
         End If
 
+        Dim DPLish As New List(Of Integer)
+        If rdo1.Checked = True Then
+            Dim sssd As String = txt1.Text.Trim
+            If Not Integer.TryParse(sssd, Nothing) Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
+            DPLish.Add(sssd)
+        ElseIf rdo2.Checked = True Then
+            Dim sdgh As String = txt21.Text.Trim
+            Dim sdgh2 As String = txt22.Text.Trim
+            If Not Integer.TryParse(sdgh, Nothing) Or Not Integer.TryParse(sdgh2, Nothing) Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
+            ' The start page must be at least 1 and no larger than the end page. For example, 3 to
+            ' 5 adds 3, 4 and 5.
+            If CDec(sdgh) > CDec(sdgh2) OrElse CDec(sdgh) <= 0 OrElse CDec(sdgh2) < 0 Then
+                MsgBox("Please enter a page from small to large.", MsgBoxStyle.Exclamation, "Warning")
+                Exit Sub
+            Else
+                For i As Integer = CInt(sdgh) To CInt(sdgh2)
+                    DPLish.Add(i)
+                Next
+            End If
+        ElseIf rdo3.Checked = True Then
+            Dim sssd As String = txt3.Text
+            If sssd.Trim <> "" Then : sssd = sssd.Replace(",", ",") : End If
+            If sssd.Trim = "" Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
+
+            ' One leading and one trailing comma are dropped so Split returns no empty edge
+            ' entries. For example, ",2,5," becomes "2,5" and then {2, 5}.
+            If Mid(sssd, 1, 1) = "," Then : sssd = Mid(sssd, 2) : End If
+            If sssd.Length > 0 AndAlso Mid(sssd, sssd.Length) = "," Then : sssd = Mid(sssd, 1, sssd.Length - 1) : End If
+
+            Dim sdgezzz As String() = Split(sssd, ",")
+            For i As Integer = 0 To sdgezzz.Length - 1
+                ' Non-integer and non-positive entries are skipped without a message. Duplicates
+                ' are kept.
+                If Integer.TryParse(sdgezzz(i), Nothing) AndAlso sdgezzz(i) > 0 Then
+                    DPLish.Add(sdgezzz(i))
+                End If
+            Next
+        End If
+
         If rdoSaveOld.Checked = True Then
             MyServices.MyAccessors.Forms.DoDeletePage_Setting.Set_SaveFolder = ""
         ElseIf rdoSaveNew.Checked = True Then
@@ -56,45 +95,6 @@ Public Class Setting
             MyServices.MyAccessors.Forms.DoDeletePage_Setting.OutFileName = ""
         End If
         rdoSave()
-        Dim DPLish As New List(Of Integer)
-        If rdo1.Checked = True Then
-            Dim sssd As String = txt1.Text.Trim
-            If Not IsNumeric(sssd) Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
-            DPLish.Add(sssd)
-        ElseIf rdo2.Checked = True Then
-            Dim sdgh As String = txt21.Text.Trim
-            Dim sdgh2 As String = txt22.Text.Trim
-            If Not IsNumeric(sdgh) Or Not IsNumeric(sdgh2) Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
-            ' The start page must be at least 1 and no larger than the end page. For example, 3 to
-            ' 5 adds 3, 4 and 5.
-            If CDec(sdgh) > CDec(sdgh2) OrElse CDec(sdgh) <= 0 OrElse CDec(sdgh2) < 0 Then
-                MsgBox("Please enter a page from small to large.", MsgBoxStyle.Exclamation, "Warning")
-                Exit Sub
-            Else
-                For i As Integer = CInt(sdgh) To CInt(sdgh2)
-                    DPLish.Add(i)
-                Next
-            End If
-        ElseIf rdo3.Checked = True Then
-            Dim sssd As String = txt3.Text
-            If sssd.Trim <> "" Then : sssd = sssd.Replace(",", ",") : End If
-            If sssd.Trim = "" Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
-
-            ' One leading and one trailing comma are dropped so Split returns no empty edge
-            ' entries. For example, ",2,5," becomes "2,5" and then {2, 5}.
-            If Mid(sssd, 1, 1) = "," Then : sssd = Mid(sssd, 2) : End If
-            If sssd.Length > 0 AndAlso Mid(sssd, sssd.Length) = "," Then : sssd = Mid(sssd, 1, sssd.Length - 1) : End If
-
-            Dim sdgezzz As String() = Split(sssd, ",")
-            For i As Integer = 0 To sdgezzz.Length - 1
-                ' Non-numeric and non-positive entries are skipped without a message. Duplicates
-                ' are kept.
-                If IsNumeric(sdgezzz(i)) AndAlso sdgezzz(i) > 0 Then
-                    DPLish.Add(sdgezzz(i))
-                End If
-            Next
-        End If
-
         MyServices.MyAccessors.Forms.DoDeletePage_Setting.RemoveList = DPLish
         Me.Close()
     End Sub
