@@ -59,14 +59,14 @@ Public Class Setting
         End If
 
         If rdoSaveOld.Checked = True Then
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.Set_SaveFolder = ""
+            My.Forms.Form1.Set_SaveFolder = ""
         ElseIf rdoSaveNew.Checked = True Then
             ' A backslash is appended, so the stored folder always ends in "\".
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.Set_SaveFolder = txtOutPut.Text & "\"
+            My.Forms.Form1.Set_SaveFolder = txtOutPut.Text & "\"
         End If
 
         If chkAddPassword.Checked = True Then
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.AddPassword = "True"
+            My.Forms.Form1.AddPassword = "True"
             Dim inumber As Integer = 0
             ' This assigns instead of OR-ing, so it must stay the first flag set or it would wipe
             ' earlier bits. 2052 already contains 4, so degraded printing adds nothing when
@@ -79,32 +79,32 @@ Public Class Setting
             If chkAllowScreenReaders.Checked = True Then : inumber = inumber Or 512 : End If
             If chkAllowAssembly.Checked = True Then : inumber = inumber Or 1024 : End If
             If chkAllowDegradedPrinting.Checked = True Then : inumber = inumber Or 4 : End If
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.iPass = inumber
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.OwnerPass = txtOwnerPassword.Text
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.UserPass = txtUserPassword.Text
+            My.Forms.Form1.iPass = inumber
+            My.Forms.Form1.OwnerPass = txtOwnerPassword.Text
+            My.Forms.Form1.UserPass = txtUserPassword.Text
         Else
             ' An empty string means no encryption. iPass is left as it was.
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.AddPassword = ""
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.OwnerPass = Nothing
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.UserPass = Nothing
+            My.Forms.Form1.AddPassword = ""
+            My.Forms.Form1.OwnerPass = Nothing
+            My.Forms.Form1.UserPass = Nothing
 
         End If
         If chkFileName.Checked = True And txtFileName.Text.Trim <> "" Then
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.OutFileName = txtFileName.Text.Trim
+            My.Forms.Form1.OutFileName = txtFileName.Text.Trim
         Else
-            MyServices.MyAccessors.Forms.DoDeletePage_Setting.OutFileName = ""
+            My.Forms.Form1.OutFileName = ""
         End If
         rdoSave()
-        MyServices.MyAccessors.Forms.DoDeletePage_Setting.RemoveList = DPLish
+        My.Forms.Form1.RemoveList = DPLish
         Me.Close()
     End Sub
 
     Private Sub rdoSave()
-        If MyServices.MyAccessors.Forms.DoDeletePage_Setting.dgPDF.RowCount = 0 Then
+        If My.Forms.Form1.dgPDF.RowCount = 0 Then
             Exit Sub
-        ElseIf MyServices.MyAccessors.Forms.DoDeletePage_Setting.dgPDF.RowCount > 0 Then
-            For iCount As Integer = 0 To MyServices.MyAccessors.Forms.DoDeletePage_Setting.dgPDF.RowCount - 1
-                Dim fn As String = MyServices.MyAccessors.Forms.DoDeletePage_Setting.dgPDF("colFile", iCount).Value
+        ElseIf My.Forms.Form1.dgPDF.RowCount > 0 Then
+            For iCount As Integer = 0 To My.Forms.Form1.dgPDF.RowCount - 1
+                Dim fn As String = My.Forms.Form1.dgPDF("colFile", iCount).Value
                 Dim o_fn As String = ""
                 If chkFileName.Checked = True And txtFileName.Text.Trim <> "" Then
                     ' Renamed outputs get a zero-based row index. For example, "out" gives out-0
@@ -122,9 +122,9 @@ Public Class Setting
                 End If
                 If rdoSaveOld.Checked = True Then
                     ' This keeps the source folder, including its trailing backslash.
-                    MyServices.MyAccessors.Forms.DoDeletePage_Setting.dgPDF("dgSaveas", iCount).Value = Mid(fn, 1, InStrRev(fn, "\")) + o_fn
+                    My.Forms.Form1.dgPDF("dgSaveas", iCount).Value = Mid(fn, 1, InStrRev(fn, "\")) + o_fn
                 Else
-                    MyServices.MyAccessors.Forms.DoDeletePage_Setting.dgPDF("dgSaveas", iCount).Value = txtOutPut.Text & "\" & o_fn
+                    My.Forms.Form1.dgPDF("dgSaveas", iCount).Value = txtOutPut.Text & "\" & o_fn
                 End If
             Next
         End If

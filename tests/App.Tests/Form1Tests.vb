@@ -4,7 +4,7 @@ Public Class Form1Tests
 
     <SetUp>
     Public Sub SetUp()
-        main = MyServices.MyAccessors.Forms.DoDeletePage_Setting
+        main = My.Forms.Form1
         main.Show()
         main.dgPDF.Rows.Clear()
         main.RemoveList = Nothing

@@ -3,7 +3,7 @@ Public Class SettingTests
 
     <SetUp>
     Public Sub SetUp()
-        main = MyServices.MyAccessors.Forms.DoDeletePage_Setting
+        main = My.Forms.Form1
         main.dgPDF.Rows.Clear()
         main.RemoveList = Nothing
     End Sub
