@@ -19,41 +19,41 @@ Public Class Setting
             Exit Sub
         End If
 
-        Dim DPLish As New List(Of Integer)
+        Dim pages As New List(Of Integer)
         If rdo1.Checked = True Then
-            Dim sssd As String = txt1.Text.Trim
-            If Not Integer.TryParse(sssd, Nothing) Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
-            DPLish.Add(sssd)
+            Dim pageText As String = txt1.Text.Trim
+            If Not Integer.TryParse(pageText, Nothing) Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
+            pages.Add(pageText)
         ElseIf rdo2.Checked = True Then
-            Dim sdgh As String = txt21.Text.Trim
-            Dim sdgh2 As String = txt22.Text.Trim
-            If Not Integer.TryParse(sdgh, Nothing) Or Not Integer.TryParse(sdgh2, Nothing) Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
+            Dim firstPage As String = txt21.Text.Trim
+            Dim lastPage As String = txt22.Text.Trim
+            If Not Integer.TryParse(firstPage, Nothing) Or Not Integer.TryParse(lastPage, Nothing) Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
             ' The start page must be at least 1 and no larger than the end page. For example, 3 to
             ' 5 adds 3, 4 and 5.
-            If CDec(sdgh) > CDec(sdgh2) OrElse CDec(sdgh) <= 0 OrElse CDec(sdgh2) < 0 Then
+            If CDec(firstPage) > CDec(lastPage) OrElse CDec(firstPage) <= 0 OrElse CDec(lastPage) < 0 Then
                 MsgBox("Please enter a page from small to large.", MsgBoxStyle.Exclamation, "Warning")
                 Exit Sub
             Else
-                For i As Integer = CInt(sdgh) To CInt(sdgh2)
-                    DPLish.Add(i)
+                For i As Integer = CInt(firstPage) To CInt(lastPage)
+                    pages.Add(i)
                 Next
             End If
         ElseIf rdo3.Checked = True Then
-            Dim sssd As String = txt3.Text
-            If sssd.Trim <> "" Then : sssd = sssd.Replace(",", ",") : End If
-            If sssd.Trim = "" Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
+            Dim pageText As String = txt3.Text
+            If pageText.Trim <> "" Then : pageText = pageText.Replace(",", ",") : End If
+            If pageText.Trim = "" Then : MsgBox("Please enter an Integer that will be deleted.", MsgBoxStyle.Exclamation, "Warning") : Exit Sub : End If
 
             ' One leading and one trailing comma are dropped so Split returns no empty edge
             ' entries. For example, ",2,5," becomes "2,5" and then {2, 5}.
-            If Mid(sssd, 1, 1) = "," Then : sssd = Mid(sssd, 2) : End If
-            If sssd.Length > 0 AndAlso Mid(sssd, sssd.Length) = "," Then : sssd = Mid(sssd, 1, sssd.Length - 1) : End If
+            If Mid(pageText, 1, 1) = "," Then : pageText = Mid(pageText, 2) : End If
+            If pageText.Length > 0 AndAlso Mid(pageText, pageText.Length) = "," Then : pageText = Mid(pageText, 1, pageText.Length - 1) : End If
 
-            Dim sdgezzz As String() = Split(sssd, ",")
-            For i As Integer = 0 To sdgezzz.Length - 1
+            Dim entries As String() = Split(pageText, ",")
+            For i As Integer = 0 To entries.Length - 1
                 ' Non-integer and non-positive entries are skipped without a message. Duplicates
                 ' are kept.
-                If Integer.TryParse(sdgezzz(i), Nothing) AndAlso sdgezzz(i) > 0 Then
-                    DPLish.Add(sdgezzz(i))
+                If Integer.TryParse(entries(i), Nothing) AndAlso entries(i) > 0 Then
+                    pages.Add(entries(i))
                 End If
             Next
         End If
@@ -67,19 +67,19 @@ Public Class Setting
 
         If chkAddPassword.Checked = True Then
             My.Forms.Form1.AddPassword = "True"
-            Dim inumber As Integer = 0
+            Dim permissions As Integer = 0
             ' This assigns instead of OR-ing, so it must stay the first flag set or it would wipe
             ' earlier bits. 2052 already contains 4, so degraded printing adds nothing when
             ' printing is checked.
-            If chkAllowPrinting.Checked = True Then : inumber = 2052 : End If
-            If chkAllowCopy.Checked = True Then : inumber = inumber Or 16 : End If
-            If chkAllowModifyContents.Checked = True Then : inumber = inumber Or 8 : End If
-            If chkAllowModifyAnnotations.Checked = True Then : inumber = inumber Or 32 : End If
-            If chkAllowFillIn.Checked = True Then : inumber = inumber Or 256 : End If
-            If chkAllowScreenReaders.Checked = True Then : inumber = inumber Or 512 : End If
-            If chkAllowAssembly.Checked = True Then : inumber = inumber Or 1024 : End If
-            If chkAllowDegradedPrinting.Checked = True Then : inumber = inumber Or 4 : End If
-            My.Forms.Form1.iPass = inumber
+            If chkAllowPrinting.Checked = True Then : permissions = 2052 : End If
+            If chkAllowCopy.Checked = True Then : permissions = permissions Or 16 : End If
+            If chkAllowModifyContents.Checked = True Then : permissions = permissions Or 8 : End If
+            If chkAllowModifyAnnotations.Checked = True Then : permissions = permissions Or 32 : End If
+            If chkAllowFillIn.Checked = True Then : permissions = permissions Or 256 : End If
+            If chkAllowScreenReaders.Checked = True Then : permissions = permissions Or 512 : End If
+            If chkAllowAssembly.Checked = True Then : permissions = permissions Or 1024 : End If
+            If chkAllowDegradedPrinting.Checked = True Then : permissions = permissions Or 4 : End If
+            My.Forms.Form1.iPass = permissions
             My.Forms.Form1.OwnerPass = txtOwnerPassword.Text
             My.Forms.Form1.UserPass = txtUserPassword.Text
         Else
@@ -95,7 +95,7 @@ Public Class Setting
             My.Forms.Form1.OutFileName = ""
         End If
         rdoSave()
-        My.Forms.Form1.RemoveList = DPLish
+        My.Forms.Form1.RemoveList = pages
         Me.Close()
     End Sub
 
