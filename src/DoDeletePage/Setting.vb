@@ -69,16 +69,16 @@ Public Class Setting
             My.Forms.Form1.AddPassword = "True"
             Dim permissions As Integer = 0
             ' This assigns instead of OR-ing, so it must stay the first flag set or it would wipe
-            ' earlier bits. 2052 already contains 4, so degraded printing adds nothing when
-            ' printing is checked.
-            If chkAllowPrinting.Checked = True Then : permissions = 2052 : End If
-            If chkAllowCopy.Checked = True Then : permissions = permissions Or 16 : End If
-            If chkAllowModifyContents.Checked = True Then : permissions = permissions Or 8 : End If
-            If chkAllowModifyAnnotations.Checked = True Then : permissions = permissions Or 32 : End If
-            If chkAllowFillIn.Checked = True Then : permissions = permissions Or 256 : End If
-            If chkAllowScreenReaders.Checked = True Then : permissions = permissions Or 512 : End If
-            If chkAllowAssembly.Checked = True Then : permissions = permissions Or 1024 : End If
-            If chkAllowDegradedPrinting.Checked = True Then : permissions = permissions Or 4 : End If
+            ' earlier bits. AllowPrinting already holds AllowDegradedPrinting, so degraded printing
+            ' adds nothing when printing is checked.
+            If chkAllowPrinting.Checked = True Then : permissions = iTextSharp.text.pdf.PdfWriter.AllowPrinting : End If
+            If chkAllowCopy.Checked = True Then : permissions = permissions Or iTextSharp.text.pdf.PdfWriter.AllowCopy : End If
+            If chkAllowModifyContents.Checked = True Then : permissions = permissions Or iTextSharp.text.pdf.PdfWriter.AllowModifyContents : End If
+            If chkAllowModifyAnnotations.Checked = True Then : permissions = permissions Or iTextSharp.text.pdf.PdfWriter.AllowModifyAnnotations : End If
+            If chkAllowFillIn.Checked = True Then : permissions = permissions Or iTextSharp.text.pdf.PdfWriter.AllowFillIn : End If
+            If chkAllowScreenReaders.Checked = True Then : permissions = permissions Or iTextSharp.text.pdf.PdfWriter.AllowScreenReaders : End If
+            If chkAllowAssembly.Checked = True Then : permissions = permissions Or iTextSharp.text.pdf.PdfWriter.AllowAssembly : End If
+            If chkAllowDegradedPrinting.Checked = True Then : permissions = permissions Or iTextSharp.text.pdf.PdfWriter.AllowDegradedPrinting : End If
             My.Forms.Form1.iPass = permissions
             My.Forms.Form1.OwnerPass = txtOwnerPassword.Text
             My.Forms.Form1.UserPass = txtUserPassword.Text

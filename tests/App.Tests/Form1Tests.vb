@@ -79,7 +79,7 @@ Public Class Form1Tests
         Dim reader As New PdfReader(result, Text.Encoding.ASCII.GetBytes("own"))
         Assert.That(reader.IsEncrypted(), [Is].True)
         Assert.That(reader.IsOpenedWithFullPermissions, [Is].True)
-        Assert.That(reader.Permissions And (2052 Or 16), [Is].EqualTo(2052))
+        Assert.That(reader.Permissions And (PdfWriter.AllowPrinting Or PdfWriter.AllowCopy), [Is].EqualTo(PdfWriter.AllowPrinting))
         Assert.That(Widths(reader), [Is].EqualTo({100.0F, 400.0F, 500.0F}))
     End Sub
 

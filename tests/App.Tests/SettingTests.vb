@@ -80,7 +80,7 @@ Public Class SettingTests
                     d.txtOwnerPassword.Text = "own" : d.txtUserPassword.Text = "usr"
                 End Sub)
         Assert.That(main.AddPassword, [Is].EqualTo("True"))
-        Assert.That(main.iPass, [Is].EqualTo(2052 Or 16 Or 1024))
+        Assert.That(main.iPass, [Is].EqualTo(PdfWriter.AllowPrinting Or PdfWriter.AllowCopy Or PdfWriter.AllowAssembly))
         Assert.That({main.OwnerPass, main.UserPass}, [Is].EqualTo({"own", "usr"}))
         Confirm(Sub(d) d.chkAddPassword.Checked = False)
         Assert.That(main.AddPassword, [Is].EqualTo(""))
