@@ -94,12 +94,12 @@ Public Class Setting
         Else
             My.Forms.Form1.OutFileName = ""
         End If
-        rdoSave()
+        SetSaveAsPaths()
         My.Forms.Form1.RemoveList = pages
         Me.Close()
     End Sub
 
-    Private Sub rdoSave()
+    Private Sub SetSaveAsPaths()
         If My.Forms.Form1.dgPDF.RowCount = 0 Then
             Exit Sub
         ElseIf My.Forms.Form1.dgPDF.RowCount > 0 Then
